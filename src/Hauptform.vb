@@ -193,6 +193,75 @@ Public Class Hauptform
     End Function
 
     ''' <summary>
+    ''' Setting of the clamp-width adjustment when part wstk1 sits at station 1 between jaws from
+    ''' von1 to bis1 and part wstk2 at station 2 between jaws from von2 to bis2. Both stations close
+    ''' on one spindle, so the adjustment makes up what station 1 needs beyond the travel of
+    ''' station 2. A part outside its jaws' range gives -1; a negative difference stays as it is.
+    ''' </summary>
+    Function Einstellwert(ByVal wstk1 As Single, ByVal von1 As Single, ByVal bis1 As Single, ByVal wstk2 As Single, ByVal von2 As Single, ByVal bis2 As Single) As Single
+        If wstk1 < von1 Or wstk1 > bis1 Or wstk2 < von2 Or wstk2 > bis2 Then
+            Einstellwert = -1
+        Else
+            Einstellwert = (wstk1 - von1) - (wstk2 - von2)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Clamping width of a round part held by Gripp inserts that stand grippAbstand mm apart on
+    ''' each jaw. 0 where the part would slip between the inserts.
+    ''' </summary>
+    Function SWausDurchm(ByVal durchmesser As Single, ByVal grippAbstand As Single) As Single
+        If durchmesser > grippAbstand Then
+            SWausDurchm = Math.Sqrt(durchmesser ^ 2 - grippAbstand ^ 2)
+        Else
+            SWausDurchm = 0
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Insert spacing that SWausDurchm was given for size slot index: 96, 68 and 40 for slots 0 to 2.
+    ''' </summary>
+    Function QuerGrippAbstand(ByVal index As Integer) As Single
+        QuerGrippAbstand = 96 - 28 * index
+    End Function
+
+    ''' <summary>
+    ''' Carrier jaws D-F and G-I put the moving jaw in position 1-3; step jaws A-C use step 1-3,
+    ''' read as adapter jaws where those stand in for the step jaws.
+    ''' </summary>
+    Function MobilBacke(ByVal backe As Char) As String
+        Select Case backe
+            Case "D", "G"
+                MobilBacke = "Trägerbacke Pos. 1"
+            Case "E", "H"
+                MobilBacke = "Trägerbacke Pos. 2"
+            Case "F", "I"
+                MobilBacke = "Trägerbacke Pos. 3"
+            Case Else
+                If CheckBoxAdapterB.Checked And Not CheckBoxStufenB.Checked Then
+                    MobilBacke = "Adapterbacke Stufe " & (Asc(backe) - Asc("A") + 1)
+                Else
+                    MobilBacke = "Stufenbacke Stufe " & (Asc(backe) - Asc("A") + 1)
+                End If
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' The fixed carrier jaw sits in position 1 for D-F and 2 for G-I; step and adapter jaws use the
+    ''' same step on both jaws.
+    ''' </summary>
+    Function FixBacke(ByVal backe As Char) As String
+        Select Case backe
+            Case "D", "E", "F"
+                FixBacke = "Trägerbacke Pos. 1"
+            Case "G", "H", "I"
+                FixBacke = "Trägerbacke Pos. 2"
+            Case Else
+                FixBacke = MobilBacke(backe)
+        End Select
+    End Function
+
+    ''' <summary>
     ''' A round part can only be gripped, so Gripp is forced and the conventional button disabled.
     ''' With both parts round only the carrier jaws stay usable, so step and adapter jaws are
     ''' unchecked and locked.
