@@ -1,0 +1,7 @@
+''' <summary>
+''' Asks before a calculation with no jaw box ticked; its buttons return OK or Cancel to the
+''' ShowDialog call.
+''' </summary>
+Public Class Dialog1
+
+End Class
