@@ -239,10 +239,11 @@ Public Class Hauptform
                 MobilBacke = "Trägerbacke Pos. 3"
             Case Else
                 If CheckBoxAdapterB.Checked And Not CheckBoxStufenB.Checked Then
-                    MobilBacke = "Adapterbacke Stufe " & (Asc(backe) - Asc("A") + 1)
+                    MobilBacke = "Adapterbacke Stufe "
                 Else
-                    MobilBacke = "Stufenbacke Stufe " & (Asc(backe) - Asc("A") + 1)
+                    MobilBacke = "Stufenbacke Stufe "
                 End If
+                MobilBacke = MobilBacke & (Asc(backe) - Asc("A") + 1)
         End Select
     End Function
 

@@ -3,7 +3,7 @@
 ''' <summary>
 ''' One test a job of the program, driven through Hauptform as a person would.
 ''' </summary>
-Public Class HauptformTests
+Partial Public Class HauptformTests
     Implements IDisposable
 
     Private ReadOnly form As New Hauptform()

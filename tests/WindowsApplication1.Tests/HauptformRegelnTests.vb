@@ -1,18 +1,7 @@
 ''' <summary>
 ''' The rules that the calculation and the input view rest on.
 ''' </summary>
-Public Class BerechnungTests
-    Implements IDisposable
-
-    Private ReadOnly form As New Hauptform()
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+Partial Public Class HauptformTests
 
     <Fact>
     Public Sub Einstellwert_BeideRichtungenUndBereichsenden()
@@ -46,10 +35,7 @@ Public Class BerechnungTests
     <Fact>
     Public Sub Adapterbacken_StehenFuerDieStufenbacken()
         ' Row B of the adapter jaws starts 12 mm lower (28): 50 on A less 30 on B gives 48.
-        form.TextBox1.Text = "50"
-        form.TextBox2.Text = "30"
-        form.CheckBoxAdapterB.Checked = True
-        form.Resultbutton.PerformClick()
+        Berechne("50", "30", form.CheckBoxAdapterB)
         form.ButtonNext.PerformClick()
 
         Assert.Equal("4", form.Label11.Text)
@@ -82,10 +68,7 @@ Public Class BerechnungTests
 
     <Fact>
     Public Sub JedeEingabeaenderung_LoeschtDieErgebnisse()
-        form.TextBox1.Text = "50"
-        form.TextBox2.Text = "30"
-        form.CheckBoxStufenB.Checked = True
-        form.Resultbutton.PerformClick()
+        Berechne("50", "30", form.CheckBoxStufenB)
         Assert.True(form.Panel1.Visible)
 
         form.RBGripp2.Checked = True
