@@ -27,6 +27,7 @@ Public Class Druckform
             g.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
         End Using
         PrintDocument1.Print()
+        bild.Dispose()
         Close()
     End Sub
 
