@@ -506,7 +506,7 @@ Public Class Hauptform
             ' Flat part A with round part B; only part B's size slots vary.
             If wstk1form = 0 And wstk2form = 1 Then
                 For o = LBound(werkstueck2rund) To UBound(werkstueck2rund)
-                    If werkstueck2 > 0 And werkstueck2rund(o) > 0 Then
+                    If werkstueck1 > 0 And werkstueck2rund(o) > 0 Then
                         For i = 0 To 5
                             For k = 0 To 5
                                 wert = 0
@@ -609,16 +609,6 @@ Public Class Hauptform
                     If werkstueck1rund(o) > 0 And werkstueck2 > 0 Then
                         For i = 0 To 5
                             For k = 0 To p
-                                If CheckBoxAdapterB.Checked = True And CheckBoxStufenB.Checked = False Then
-                                    Select Case k
-                                        Case 0
-                                            stufenbacken(k, 1) = stufenbacken(k, 1) - 5
-                                        Case 1, 2
-                                            stufenbacken(k, 0) = stufenbacken(k, 0) - 12
-                                            stufenbacken(k, 1) = stufenbacken(k, 1) - 12
-                                    End Select
-                                End If
-
                                 wert = 0
                                 wert = Einstellwert(werkstueck1rund(o), traegerbacken(i, 0), traegerbacken(i, 1), werkstueck2, stufenbacken(k, 0), stufenbacken(k, 1))
                                 If wert >= 0 Then
@@ -869,6 +859,11 @@ Public Class Hauptform
             End If
         End If
 
+
+        ' With six or more fits m stays on the last slot, which is filled too; count it.
+        If m = UBound(spannweitenEinstellwert) AndAlso backenStation1(m) <> Nothing Then
+            m = m + 1
+        End If
 
         ' m is still -1 only when no fit was found.
         If m >= 0 Then

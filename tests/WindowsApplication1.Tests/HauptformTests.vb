@@ -123,6 +123,15 @@ Partial Public Class HauptformTests
         Assert.Equal("Fixbacke: Trägerbacke Pos. 1", form.LblFix1.Text)
         Assert.Equal("Mobilbacke: Stufenbacke Stufe 1", form.LblMobil2.Text)
         Assert.Equal(14.0!, CSng(form.LblSWEinstellung.Text))
+
+        ' Ø50 clamps at 30 on D; 84 still fits adapter row A (4-84): 80 less 20.
+        form.CheckBoxStufenB.Checked = False
+        form.CheckBoxRund1.Checked = True
+        Berechne("50", "84", form.CheckBoxAdapterB)
+
+        Assert.Equal("2", form.Label11.Text)
+        Assert.Equal("Mobilbacke: Adapterbacke Stufe 1", form.LblMobil1.Text)
+        Assert.Equal(60.0!, CSng(form.LblSWEinstellung.Text))
     End Sub
 
     <Fact>
